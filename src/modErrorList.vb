@@ -226,7 +226,7 @@ Module modErrorList
     Public Const ERR_READEXPANDEDPOINTSSTATUS As Integer = -2147215889
     Public Const ERR_READAREAOPTIONSSTATUS As Integer = -2147215888
     Public Const ERR_READKEYPADOPTIONSSTATUS As Integer = -2147215887
-    Public Const ERR_READFLAGSTATUS As Integer = -2147215904
+    Public Const ERR_READFLAGSTATUS As Integer = -2147215886
 
     ''' <summary>
     ''' This group follows the shared order for its first 19 entries, then adds MICP and INTDIAG at
